@@ -143,14 +143,19 @@ Public Class AuTimeClock
     Public Sub SetDisValue(ByVal thistime As DateTime)
         Me._Stime_Value = thistime
         ' Visible reads false whenever a parent panel is hidden, so layouts without hours show
-        ' total minutes here, e.g. 1 h 5 min as 65.
+        ' total minutes here, e.g. 1 h 5 min as 65, and the layout without minutes total seconds.
+        ' Hours count past a day, e.g. 30 h as 30.
         If (Me.Dis8Seg1.Visible) Then
-            Me.Dis8Seg1.NumValueEqu(Me._Stime_Value.Hour)
+            Me.Dis8Seg1.NumValueEqu((Me._Stime_Value.Day - 1) * 24 + Me._Stime_Value.Hour)
             Me.Dis8Seg2.NumValueEqu(Me._Stime_Value.Minute)
         Else
             Me.Dis8Seg2.NumValueEqu((Me._Stime_Value.Hour * 60 + Me._Stime_Value.Minute))
         End If
-        Me.Dis8Seg3.NumValueEqu(Me._Stime_Value.Second)
+        If (Me.Dis8Seg2.Visible) Then
+            Me.Dis8Seg3.NumValueEqu(Me._Stime_Value.Second)
+        Else
+            Me.Dis8Seg3.NumValueEqu(Me._Stime_Value.Minute * 60 + Me._Stime_Value.Second)
+        End If
     End Sub
     Public Sub UpDateHexValue()
         ' Only visible digits are appended, in hours, minutes, seconds, hundredths order, so the
