@@ -15,7 +15,7 @@ Module Example
         panel.Controls.AddRange(New Control() {Clock, Scroll, TeamName, GameTimer, Bright, Buzzer})
         window.Controls.Add(panel)
         AddHandler window.Shown, Sub()
-                                     ' Neither raises HexChanged at Load.
+                                     ' TeamNameDot raises no HexChanged at Load, so the host reads both values once shown.
                                      Console.WriteLine("DotScroll " & Scroll._HexValue)
                                      Console.WriteLine("TeamNameDot " & TeamName._HexValue)
                                      Poll.Start()
