@@ -12,6 +12,11 @@ Public Class Dis8SegTests
         seg.isZeroMask = False
         seg.UpDateHexValue()
         Assert.Equal("00130005", seg._Hex_Value)
+        seg.DisNumBit = 10
+        Assert.Equal(Integer.MaxValue, seg.MaxNum)
+        seg.NumValueEqu(1234567890)
+        seg.UpDateHexValue()
+        Assert.Equal("1234567890", Child(Of Label)(seg, "LB_Value").Text)
     End Sub
 
     <Fact>
@@ -233,6 +238,9 @@ Public Class DotScrollTests
         Assert.Equal(7, scroll.ScrollSpeed)
         scroll.ScrollStrTxt = "GO"
         Assert.Equal(0, scroll.ScrollSpeed)
+        scroll.ScrollStrTxt = "GOAL FOR HOME"
+        Assert.Equal(7, scroll.ScrollSpeed)
+        scroll.ScrollStrTxt = "GO"
         Click(scroll, "Button1")
         Click(scroll, "Button9")
         Click(scroll, "Button10")

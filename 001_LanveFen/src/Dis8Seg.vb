@@ -7,7 +7,7 @@ Partial Public Class Dis8Seg
     Private _DisNumBit As Integer = 1
     Private _Num_Value As Integer
     '============================点位控制
-    Private _Pot_On(8) As Boolean
+    Private _Pot_On(9) As Boolean
     Private _AddNum As Integer = 1
     Private _SubNum As Integer = 1
     Private _MaxNumValue As Integer = 9
@@ -53,9 +53,9 @@ Partial Public Class Dis8Seg
             For n = 0 To _DisNumBit - 1
                 _Pot_On(n) = True
             Next
-            ' The maximum becomes the largest number with this many digits, so 3 digits give 999.
-            ' The minimum returns to 0.
-            _MaxNumValue = 10 ^ _DisNumBit - 1
+            ' The maximum becomes the largest number with this many digits, so 3 digits give 999;
+            ' 10 digits give Integer.MaxValue. The minimum returns to 0.
+            _MaxNumValue = Math.Min(10 ^ _DisNumBit - 1, Integer.MaxValue)
             _MinNumValue = 0
             UpDateHexValue()
         End Set
@@ -83,8 +83,8 @@ Partial Public Class Dis8Seg
         End Get
         Set(ByVal Value As Integer)
             _AddNum = Value
-            ' A step of 1 leaves the button text as it is.
-            If _AddNum > 1 Then BT_ADD.Text = "+" + _AddNum.ToString
+            ' A step of 1 shows the plain sign.
+            If _AddNum > 1 Then BT_ADD.Text = "+" + _AddNum.ToString Else BT_ADD.Text = "+"
         End Set
     End Property
     Public Property SubNum() As Integer
@@ -93,7 +93,7 @@ Partial Public Class Dis8Seg
         End Get
         Set(ByVal Value As Integer)
             _SubNum = Value
-            If _SubNum > 1 Then BT_SUB.Text = "-" + _SubNum.ToString
+            If _SubNum > 1 Then BT_SUB.Text = "-" + _SubNum.ToString Else BT_SUB.Text = "-"
         End Set
     End Property
     Public Property MaxNum() As Integer

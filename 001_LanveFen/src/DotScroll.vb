@@ -56,11 +56,14 @@ Public Class DotScroll
         Me.TextBox1.Text = StrTxt
         '设置DisDotStr1字符
         DisDotStr1.SetCharValue(TextBox1.Text)
-        ' A message that fits within MaxCharLength gets speed 0. Nothing here restores the speed
-        ' when a later, longer text no longer fits; only the arrow buttons raise it again.
+        ' A message that fits within MaxCharLength gets speed 0; a later, longer text that finds
+        ' speed 0 scrolls again at the default 7.
         If DisDotStr1.RealCharLength <= DisDotStr1.MaxCharLength Then
             char_speed_set = 0
+        ElseIf char_speed_set = 0 Then
+            char_speed_set = 7
         End If
+        Speed_Dis()
         _HexValue = DisDotStr1._HexValue
         RaiseEvent HexChanged(_HexValue)
     End Sub
@@ -114,13 +117,14 @@ Public Class DotScroll
         Dim MsgBack As Boolean = My.Computer.FileSystem.FileExists(Me.Name.ToString & ".MS")
         If MsgBack Then
             MsgStr = My.Computer.FileSystem.ReadAllText(Me.Name.ToString & ".MS")
-            ' The 200 limit matches TextBox1.MaxLength. An over-long file is reset on disk, but
-            ' TextBox1 stays empty for this session.
+            ' The 200 limit matches TextBox1.MaxLength. An over-long file is reset on disk and in
+            ' TextBox1.
             If MsgStr.Length <= 200 Then
                 TextBox1.Text = MsgStr
             Else
                 MsgBox("Char Length Error!" & vbCrLf & "Char Length must less then 200" & vbCrLf & "Set To Space", vbOKOnly, "Warning")
                 My.Computer.FileSystem.WriteAllText(Me.Name.ToString & ".MS", "ScrollMessage", False)
+                TextBox1.Text = "ScrollMessage"
             End If
         Else
             TextBox1.Text = "ScrollMessage"

@@ -75,13 +75,15 @@ Public Class TeamNameDot
                 DisDotStr1.SetCharValue(MsgStr)
             Else
                 MsgBox("Char Length Error!" & vbCrLf & "Char Length must less then " & _charmaxlength.ToString & vbCrLf & "Set To Space", vbOKOnly, "Warning")
-                ' The preview is not updated here, so _HexValue takes whatever DisDotStr1 already
-                ' holds.
+                ' The file, the text box and the preview all return to "TN".
                 My.Computer.FileSystem.WriteAllText(Me.Label1.Text & ".NM", "TN", False)
+                Me.TextBox1.Text = "TN"
+                DisDotStr1.SetCharValue("TN")
             End If
         Else
-            ' A new file gets "TN", but TextBox1 is left empty.
+            ' A new file gets "TN", and so do the text box and the preview.
             My.Computer.FileSystem.WriteAllText(Me.Label1.Text & ".NM", "TN", False)
+            Me.TextBox1.Text = "TN"
             DisDotStr1.SetCharValue("TN")
         End If
         ' Load raises no HexChanged, so the host must read _HexValue itself.
