@@ -144,8 +144,13 @@ Public Class TimerCtrlATests
         Dim count = Log.Count
         timer.Set_Time_Value(DateTime.MinValue.AddMinutes(5), True)
         Assert.Equal(count, Log.Count)
+        timer.Time_Pause()
+        Assert.True(Child(Of RadioButton)(timer, "RadioButton_DW").Enabled)
         timer.Dw_Checked()
         Assert.Equal("DW_SET 00:02:00", Log.Last())
+        timer.Time_Run()
+        Tick(timer, 120)
+        Tick(timer)
         timer.Time_Pause()
         timer.Time_Run()
         Tick(timer)

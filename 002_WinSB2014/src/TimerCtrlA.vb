@@ -397,10 +397,12 @@ Public Class TimerCtrlA
 	End Sub
 
 	Public Sub Time_Pause()
-		' This sets the same state as a Pause click, so the next click resumes without reloading
-		' the run time.
-		Me.BT_Start.Text = "ReStart"
-		Me.Label_GAME_STATUS.Text = "Paused"
+		' Only a running timer pauses. This sets the same state as a Pause click, so the next click
+		' resumes without reloading the run time.
+		If Me.Label_GAME_STATUS.Text = "Running" Then
+			Me.BT_Start.Text = "ReStart"
+			Me.Label_GAME_STATUS.Text = "Paused"
+		End If
 	End Sub
 
 End Class
