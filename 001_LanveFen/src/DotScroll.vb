@@ -28,7 +28,7 @@ Public Class DotScroll
         End Get
         Set(ByVal value As Integer)
             ' Speed_Dis is not called here, so the label shows the old number until a button is
-            ' pressed.
+            ' pressed or a message is set.
             char_speed_set = value
         End Set
     End Property
