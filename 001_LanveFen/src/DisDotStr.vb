@@ -95,9 +95,9 @@ Partial Public Class DisDotStr
         ' otherwise.
         If _RelLength < _MaxLength Then
             If _LeftAlign = True Then
-                CharValue = CType(New String(CharValue) + Space(_MaxLength - _RelLength), Char())
+                CharValue = New String(CharValue) + Space(_MaxLength - _RelLength)
             Else
-                CharValue = CType(Space(_MaxLength - _RelLength) + New String(CharValue), Char())
+                CharValue = Space(_MaxLength - _RelLength) + New String(CharValue)
             End If
         End If
         _RelLength = CharValue.Length Mod 256
@@ -114,18 +114,18 @@ Partial Public Class DisDotStr
                 End If
                 ' Hex is not zero-padded, so each character gives two digits only while codes
                 ' stay 16 or above. "A" gives "41".
-                str = str + Hex(Asc(CharValue(i))).ToString
+                str = str + Hex(Asc(CharValue(i)))
             Else
                 ' Digits map to "00" to "09". Upper and lower case letters share codes "10" to
                 ' "29", for example "A" and "a" both give "10". Any other unlisted character
                 ' becomes "0A" and sets the error flag.
                 Select Case Asc(CharValue(i))
                     Case 48 To 57
-                        HexText = "0" & Hex(Asc(CharValue(i)) - 48).ToString
+                        HexText = "0" & Hex(Asc(CharValue(i)) - 48)
                     Case 65 To 90
-                        HexText = Hex(Asc(CharValue(i)) - 49).ToString
+                        HexText = Hex(Asc(CharValue(i)) - 49)
                     Case 97 To 122
-                        HexText = Hex(Asc(CharValue(i)) - 81).ToString
+                        HexText = Hex(Asc(CharValue(i)) - 81)
                     Case 32
                         HexText = "0A"
                     Case 45

@@ -78,7 +78,7 @@ Public Class DotScroll
         Else
             ' The file is named after the control's Name and is relative to the current directory.
             ' Two instances with the same Name share one file.
-            My.Computer.FileSystem.WriteAllText(Me.Name.ToString & ".MS", TextBox1.Text, False)
+            My.Computer.FileSystem.WriteAllText(Me.Name & ".MS", TextBox1.Text, False)
             Button1.Text = "SET"
             Me.Panel1.Visible = False
             Me.Panel2.Visible = False
@@ -114,16 +114,16 @@ Public Class DotScroll
     '动态显示文本框 
     Private Sub ScreenDotScroll_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim MsgStr As String = ""
-        Dim MsgBack As Boolean = My.Computer.FileSystem.FileExists(Me.Name.ToString & ".MS")
+        Dim MsgBack As Boolean = My.Computer.FileSystem.FileExists(Me.Name & ".MS")
         If MsgBack Then
-            MsgStr = My.Computer.FileSystem.ReadAllText(Me.Name.ToString & ".MS")
+            MsgStr = My.Computer.FileSystem.ReadAllText(Me.Name & ".MS")
             ' The 200 limit matches TextBox1.MaxLength. An over-long file is reset on disk and in
             ' TextBox1.
             If MsgStr.Length <= 200 Then
                 TextBox1.Text = MsgStr
             Else
                 MsgBox("Char Length Error!" & vbCrLf & "Char Length must less then 200" & vbCrLf & "Set To Space", vbOKOnly, "Warning")
-                My.Computer.FileSystem.WriteAllText(Me.Name.ToString & ".MS", "ScrollMessage", False)
+                My.Computer.FileSystem.WriteAllText(Me.Name & ".MS", "ScrollMessage", False)
                 TextBox1.Text = "ScrollMessage"
             End If
         Else

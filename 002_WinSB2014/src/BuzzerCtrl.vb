@@ -25,8 +25,8 @@ Public Class BuzzerCtrl
     Private Sub Button_BUZZER_Click(sender As Object, e As EventArgs) Handles Button_BUZZER.Click
         Dim selidx As Integer = Me.ComboBox_Buzzer.SelectedIndex
         ' Index 1 sends 2. Any other index sends 4.
-        Select Case selidx.ToString
-            Case "1" '0.5S
+        Select Case selidx
+            Case 1 '0.5S
                 _Buzzer = 2
             Case Else '3S
                 _Buzzer = 4

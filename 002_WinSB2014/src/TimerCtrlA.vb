@@ -30,7 +30,7 @@ Public Class TimerCtrlA
 
 		' Timer1 keeps the default 100 ms interval, but this text only changes when the second
 		' rolls over, so the TextChanged handler below runs about once per second.
-		Me.Label_RTC_SS.Text = String.Format("{0:0#}", Now.Second).ToString
+		Me.Label_RTC_SS.Text = String.Format("{0:0#}", Now.Second)
 
 	End Sub
 
@@ -82,8 +82,8 @@ Public Class TimerCtrlA
 	''' </summary>
 	Private Sub Label_RTC_SS_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label_RTC_SS.TextChanged
 
-		Me.Label_RTC_MM.Text = String.Format("{0:0#}", Now.Minute).ToString
-		Me.Label_RTC_HH.Text = String.Format("{0:0#}", Now.Hour).ToString
+		Me.Label_RTC_MM.Text = String.Format("{0:0#}", Now.Minute)
+		Me.Label_RTC_HH.Text = String.Format("{0:0#}", Now.Hour)
 
 		If Me.Label_GAME_STATUS.Text = "Running" Then
 
@@ -335,9 +335,9 @@ Public Class TimerCtrlA
 
 			If IsUpdataSet Then
 				_Set_Dw_Time = _thistime
-				Me.Label_SDWTIME_HH.Text = String.Format("{0:0#}", _Set_Dw_Time.Hour).ToString
-				Me.Label_SDWTIME_MM.Text = String.Format("{0:0#}", _Set_Dw_Time.Minute).ToString
-				Me.Label_SDWTIME_SS.Text = String.Format("{0:0#}", _Set_Dw_Time.Second).ToString
+				Me.Label_SDWTIME_HH.Text = String.Format("{0:0#}", _Set_Dw_Time.Hour)
+				Me.Label_SDWTIME_MM.Text = String.Format("{0:0#}", _Set_Dw_Time.Minute)
+				Me.Label_SDWTIME_SS.Text = String.Format("{0:0#}", _Set_Dw_Time.Second)
 				RaiseEvent Time_Change("DW_SET", _Set_Dw_Time)
 			Else
 				RaiseEvent Time_Change("RUN_SET", _Run_Time)
@@ -350,9 +350,9 @@ Public Class TimerCtrlA
 
 			If IsUpdataSet Then
 				_Set_Up_Time = _thistime
-				Me.Label_SUPTIME_HH.Text = String.Format("{0:0#}", _Set_Up_Time.Hour).ToString
-				Me.Label_SUPTIME_MM.Text = String.Format("{0:0#}", _Set_Up_Time.Minute).ToString
-				Me.Label_SUPTIME_SS.Text = String.Format("{0:0#}", _Set_Up_Time.Second).ToString
+				Me.Label_SUPTIME_HH.Text = String.Format("{0:0#}", _Set_Up_Time.Hour)
+				Me.Label_SUPTIME_MM.Text = String.Format("{0:0#}", _Set_Up_Time.Minute)
+				Me.Label_SUPTIME_SS.Text = String.Format("{0:0#}", _Set_Up_Time.Second)
 				RaiseEvent Time_Change("UP_SET", _Set_Up_Time)
 			Else
 				RaiseEvent Time_Change("RUN_SET", _Run_Time)
