@@ -172,14 +172,12 @@ Partial Public Class Dis8Seg
         Dim PotChar As Char
         Dim i As Integer
         Dim CalNum As Integer '计算数
-        Dim Tmp As Integer
         Dim str As String
         Dim Tstr As String
         Tstr = ""
         str = ""
         HexChar = "0"
         PotChar = "0"
-        Tmp = _Num_Value
         ' When masking is on, leading zeros are sent as "A" instead of "0".
         Dim zeromask As Char = "A"
         If _Zero_mask_EN = False Then zeromask = "0"

@@ -76,13 +76,10 @@ Partial Public Class DisDotStr
     Public Sub SetCharValue(ByVal CharVal As String)
         '分裂字串为数组，判断长度，字符类型，是否有空格，计算字串
         Dim i As Integer
-        Dim ns As Integer = 0
         Dim str As String
-        Dim CharValue() As Char = New Char(257) {}   '请留意值，可能超出
+        Dim CharValue() As Char
         Dim HexText As String = ""
-        Dim CharText As String = ""
         str = ""
-        HexText = ""
         '分割的依目标字符，可以是多个字符，构成数组，也可以是单个字符，或字符串，可以用ToCharArrayRankOne函数转换到数组
         '分裂的时候，内容被分拆到了数组里面，有可能有空格，
         CharValue = Trim(CharVal)
