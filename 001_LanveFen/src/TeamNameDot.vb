@@ -1,7 +1,7 @@
 Public Class TeamNameDot
     Dim _charmaxlength As Integer = 10
     Public _HexValue As String = "" '外部接口
-    Public Event HexChanged(ByVal addrcode As String)
+    Public Event HexChanged(ByVal HexValue As String)
 
     '最大长度
     Public Property MaxCharLength() As Integer
@@ -63,7 +63,7 @@ Public Class TeamNameDot
     End Property
 
     '动态显示文本框 
-    Private Sub ScreenDotTwo_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub TeamNameDot_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim MsgStr As String = ""
         Dim MsgBack As Boolean = My.Computer.FileSystem.FileExists(Me.Label1.Text & ".NM")
         If MsgBack Then

@@ -34,7 +34,7 @@ Public Class TimerCtrlA
 
 	End Sub
 
-	Private Sub TimerCtrl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+	Private Sub TimerCtrlA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		_Set_Dw_Time_List(0) = 0
 		_Set_Dw_Time_List(1) = 180
